@@ -49,6 +49,14 @@ Public NotInheritable Class Big_Emoticons
         Nyan.Close()
         Fancy.Close()
         Escape.Close()
+        Puppet.Close()
+        Sheep.Close()
+        Lennati.Close()
+        LennyWorm.Close()
+        lennybird.Close()
+        Likeemoti.Close()
+        MSGF.Close()
+        creeper.Close()
 
 
     End Sub

@@ -13,6 +13,13 @@ Public Class FavouriteTests
         Return Enumerable.Range(4, 10).Select(Function(i) DirectCast(common.Controls("Button" & i), Button)).ToArray()
     End Function
 
+    ' Copy mode off: every copy button disabled, and Button3 shown in place of Button14.
+    Private Shared Sub AssertCopyModeOff(common As Emotiworld_1._0._2.Common)
+        Assert.All(CopyButtons(common), Sub(b) Assert.False(b.Enabled))
+        Assert.True(common.Button3.Visible)
+        Assert.False(common.Button14.Visible)
+    End Sub
+
     <Fact>
     Public Sub LoadShowsTheTenSettingsWithCopyModeOff()
         For Each slot In Slots
@@ -22,9 +29,7 @@ Public Class FavouriteTests
         For Each slot In Slots
             Assert.Equal("saved " & slot, common.Controls(slot).Text)
         Next
-        Assert.All(CopyButtons(common), Sub(b) Assert.False(b.Enabled))
-        Assert.True(common.Button3.Visible)
-        Assert.False(common.Button14.Visible)
+        AssertCopyModeOff(common)
         common.Close()
     End Sub
 
@@ -79,9 +84,7 @@ Public Class FavouriteTests
         Assert.False(common.Button3.Visible)
         Assert.True(common.Button14.Visible)
         common.Button14.PerformClick()
-        Assert.All(CopyButtons(common), Sub(b) Assert.False(b.Enabled))
-        Assert.True(common.Button3.Visible)
-        Assert.False(common.Button14.Visible)
+        AssertCopyModeOff(common)
         common.Close()
     End Sub
 
