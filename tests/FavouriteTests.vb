@@ -98,6 +98,10 @@ Public Class FavouriteTests
         Assert.Equal("first", Clipboard.GetText())
         common.Button13.PerformClick()
         Assert.Equal("last", Clipboard.GetText())
+        ' A slot emptied after copy mode went on keeps its button enabled, and copies nothing.
+        common.one.Text = ""
+        common.Button4.PerformClick()
+        Assert.Equal("last", Clipboard.GetText())
         common.Close()
     End Sub
 
